@@ -1,6 +1,6 @@
 Public Class fVersionInfo
 
-    Private Sub fVersion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub fVersionInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         PictureBox1.Image = SoftwareInfo.AppIcon.ToBitmap
         lAppName.Text = SoftwareInfo.Name
         lVersion.Text = "Version " & SoftwareInfo.Version & SoftwareInfo.BetaVer
@@ -13,7 +13,7 @@ Public Class fVersionInfo
         Hide()
     End Sub
 
-    Private Sub llWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lWebsite.LinkClicked
+    Private Sub lWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lWebsite.LinkClicked
         lWebsite.LinkVisited = True
         Process.Start(SoftwareInfo.Website)
     End Sub
@@ -21,7 +21,7 @@ Public Class fVersionInfo
     ''' <summary>
     ''' Any click on the label hides the dialog, including clicks on the link.
     ''' </summary>
-    Private Sub llWebsite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lWebsite.Click
+    Private Sub lWebsite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lWebsite.Click
         Hide()
     End Sub
 
